@@ -10,11 +10,8 @@ Public Class Form1
         End
     End Sub
 
-    ''' <summary>
-    ''' "Refresh" reloads the designer's start page, not the current page.
-    ''' </summary>
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        WebBrowser1.Navigate("http://www.youtube.com/xl")
+        WebBrowser1.Refresh()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
