@@ -1,4 +1,4 @@
-'The jobs of ViKing's windows, clicked through the forms that the program itself builds.
+'ViKing's windows, clicked through the forms that the program itself builds.
 Public Class FormTests
 
     <Fact>
